@@ -4,6 +4,8 @@ Imports DocumentLibrary.Data
 Imports DocumentLibrary.Rules
 Imports DocumentLibrary.Rules.Common
 Imports DocumentLibrary.Data.Common
+Imports Document = DocumentLibrary.Rules.Common.Document
+Imports Document_Group_Details = DocumentLibrary.Rules.Common.Document_Group_Details
 
 Namespace Forms.Group
 Public Class frmDocumentGroupDetails
