@@ -305,7 +305,7 @@ Public Class frmRiepilog
                     Dim _EntityName As String = row.Cells(DGW_EntityNameColumn.Name).Value
                     Dim _SubEntityType As Integer = row.Cells(DGW_SubEntityTypeColumn.Name).Value
 
-                    DataPLAN_SDK.Rules.Common.Entity.EntityModify(_EntityName, _SubEntityType, _IdDocument)
+                    _Result = DataPLAN_SDK.Rules.Common.Entity.EntityModify(_EntityName, _SubEntityType, _IdDocument)
                 Next
 
                 If _Result = Windows.Forms.DialogResult.OK Then GridFill()

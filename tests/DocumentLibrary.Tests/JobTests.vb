@@ -121,6 +121,20 @@ Public Class JobTests
     End Sub
 
     <Fact>
+    Public Sub SummaryReloadsTheGridAfterModifyOnDocuments()
+        Archive.Fresh()
+        Dim summary As New frmRiepilog()
+        summary.Show()
+        Assert.Equal("Trovati: 5", summary.lblRowCount.Text)
+        ' A document of the person leaves the module's archive meanwhile.
+        DataPLAN_SDK.Rules.Common.Entity.EntityTrash("Transport", 1, CLng(summary.DGW.Rows(4).Cells(0).Value))
+        summary.DGW.ClearSelection()
+        summary.DGW.Rows(0).Selected = True
+        summary.btnModifyDGW.PerformClick()
+        Assert.Equal("Trovati: 4", summary.lblRowCount.Text)
+    End Sub
+
+    <Fact>
     Public Sub NumberingIsSharedAcrossGroupedTypes()
         Archive.Fresh()
         Dim idGroup As Integer = Archive.NewGroup("NUMERAZIONE")
