@@ -38,6 +38,18 @@ Namespace Rules
             End Function
         End Class
 
+        ''' <summary>Runs work on an open connection in one transaction, commits it and closes the connection.</summary>
+        Public Function InTransaction(Of T)(ByVal connectionString As String, ByVal work As Func(Of CommandConnection, T)) As T
+            Dim connection As New CommandConnection(connectionString)
+            Try
+                Dim result As T = work(connection)
+                connection.Transaction.Commit()
+                Return result
+            Finally
+                connection.Connection.Close()
+            End Try
+        End Function
+
         ''' <summary>Runs the query and fills the given table, which it returns.</summary>
         Public Function cmdSelect(ByVal table As DataTable, ByVal sql As String, ByVal connection As CommandConnection) As DataTable
             Using adapter As New SqliteDataAdapter(CType(connection.NewCommand(sql), SqliteCommand))

@@ -13,14 +13,7 @@ Namespace Rules.Common
         End Function
 
         Friend Function People(Of T)(ByVal work As Func(Of CommandConnection, T)) As T
-            Dim connection As New CommandConnection(Setting.SettingArchive.StringConnection("People.mdb"))
-            Try
-                Dim result As T = work(connection)
-                connection.Transaction.Commit()
-                Return result
-            Finally
-                connection.Connection.Close()
-            End Try
+            Return InTransaction(Setting.SettingArchive.StringConnection("People.mdb"), work)
         End Function
     End Module
 

@@ -102,14 +102,7 @@ Public MustInherit Class DocumentModule
     ''' <summary>Runs work on the module's archive in one transaction.</summary>
     Private Function Archive(ByVal work As Func(Of CommandConnection, Object)) As Object
         Dim file As String = IO.Path.Combine(DataPLAN_SDK.Rules.Setting.SettingArchive.ServerPath, DataPLAN_SDK.Rules.Setting.SettingArchive.SettingCommonFolder, m_Name & ".mdb")
-        Dim connection As New CommandConnection("Data Source=" & file)
-        Try
-            Dim result As Object = work(connection)
-            connection.Transaction.Commit()
-            Return result
-        Finally
-            connection.Connection.Close()
-        End Try
+        Return InTransaction("Data Source=" & file, work)
     End Function
 
 #Region "Not called by DocumentLibrary"

@@ -24,13 +24,7 @@ Public Module Program
             Dim file As String = IO.Path.Combine(common, IO.Path.GetFileNameWithoutExtension(script) & ".mdb")
             If Not IO.File.Exists(file) Then
                 IO.File.Create(file).Close()
-                Dim connection As New DataAccess.CommandConnection("Data Source=" & file)
-                Try
-                    connection.NewCommand(IO.File.ReadAllText(IO.Path.Combine(scripts, script))).ExecuteNonQuery()
-                    connection.Transaction.Commit()
-                Finally
-                    connection.Connection.Close()
-                End Try
+                DataAccess.InTransaction("Data Source=" & file, Function(c) c.NewCommand(IO.File.ReadAllText(IO.Path.Combine(scripts, script))).ExecuteNonQuery())
             End If
         Next
         Security.Common.SignIn()

@@ -1,4 +1,3 @@
-Imports DataPLAN_SDK.Rules.Security
 Imports xPlanToolkit.Windows.Form.MessageBox
 Imports DocumentLibrary.Forms
 Imports DocumentLibrary.Forms.Group
