@@ -145,6 +145,8 @@ Public Class JobTests
         Assert.True(Document.IsNumberPresent("Invoice", 1, 12, Year, 0))
         Assert.False(Document.IsNumberPresent("Invoice", 1, 1, Year, 1))
         Assert.True(Document.IsNumberPresent("Invoice", 1, 1, Year, 0))
+        Assert.True(Document.IsNumberPresent("Invoice", 2, 4, Year, 0))
+        Assert.False(Document.IsNumberPresent("Invoice", 2, 5, Year, 0))
     End Sub
 
     <Fact>
