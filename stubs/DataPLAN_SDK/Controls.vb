@@ -23,7 +23,6 @@ End Namespace
 Namespace Controls.SearchGrid
 
     Public Class Item
-        Public Property FieldName As String
         Public Property FieldValue As String
     End Class
 
@@ -41,7 +40,7 @@ Namespace Controls.SearchGrid
         End Sub
 
         Public Sub InsertItem(ByVal caption As String, ByVal fieldName As String, ByVal fieldValue As String, ByVal format As xPlanToolkit.Drawing.Format.Common.Value, ByVal source As Object, ByVal mask As String, ByVal visible As Boolean)
-            Dim item As New Item With {.FieldName = fieldName, .FieldValue = fieldValue}
+            Dim item As New Item With {.FieldValue = fieldValue}
             m_Items.Add(item)
             Dim box As New Global.System.Windows.Forms.TextBox With {.Text = fieldValue, .Width = 150, .Tag = item, .Visible = visible}
             AddHandler box.KeyDown, AddressOf Box_KeyDown
