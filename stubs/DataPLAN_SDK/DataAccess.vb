@@ -20,6 +20,11 @@ Namespace Rules
                 If Not IO.File.Exists(file) Then Throw New IO.FileNotFoundException("Archivio non trovato: " & file, file)
                 Connection = New SqliteConnection("Data Source=" & file)
                 Connection.Open()
+                ' Jet always enforces the archive's relationships; SQLite only when asked, before the transaction.
+                Using pragma As DbCommand = Connection.CreateCommand()
+                    pragma.CommandText = "PRAGMA foreign_keys = ON"
+                    pragma.ExecuteNonQuery()
+                End Using
                 Transaction = Connection.BeginTransaction(IsolationLevel.ReadCommitted)
             End Sub
 

@@ -87,6 +87,23 @@ Public Class JobTests
     End Sub
 
     <Fact>
+    Public Sub EscapeClosesTheModalDialogAndGivesTheOwnerBack()
+        Archive.Fresh()
+        Dim owner As New Form()
+        owner.Show()
+        Dim details As New frmDocumentGroupDetails(Archive.NewGroup("VENDITE"))
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick, Sub()
+                                   timer.Stop()
+                                   GetType(Form).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(details, {New KeyEventArgs(Keys.Escape)})
+                               End Sub
+        AddHandler details.Shown, Sub() timer.Start()
+        Assert.Equal(DialogResult.Cancel, details.ShowDialog(owner))
+        Assert.True(owner.Enabled)
+        owner.Close()
+    End Sub
+
+    <Fact>
     Public Sub SummaryShowsPeopleByLetterAndTheirDocumentsOfTheYear()
         Archive.Fresh()
         Dim summary As New frmRiepilog()
@@ -147,6 +164,11 @@ Public Class JobTests
         Assert.True(Document.IsNumberPresent("Invoice", 1, 1, Year, 0))
         Assert.True(Document.IsNumberPresent("Invoice", 2, 4, Year, 0))
         Assert.False(Document.IsNumberPresent("Invoice", 2, 5, Year, 0))
+
+        ' Deleting the group, as the groups list does, takes its document types with it.
+        Document_Group.Delete(idGroup)
+        Assert.Equal(9S, Document.GetLastNumber("Invoice", 1, Year))
+        Assert.Equal(0, Document_Group_Details.GetList().Rows.Count)
     End Sub
 
     <Fact>

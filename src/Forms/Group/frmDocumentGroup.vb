@@ -20,7 +20,7 @@ Public Class frmDocumentGroup
   Private Sub frm_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
     If e.KeyCode = Keys.Escape Then
       ' KeyPreview lets the form see Escape before the grid does.
-      Me.Dispose()
+      Me.Close()
     End If
   End Sub
 

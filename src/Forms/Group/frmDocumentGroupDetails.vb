@@ -29,7 +29,7 @@ Public Class frmDocumentGroupDetails
     Private Sub frm_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) _
     Handles Me.KeyDown
         ' KeyPreview lets the form see Escape before the focused control does.
-        If e.KeyCode = Windows.Forms.Keys.Escape Then Me.Dispose()
+        If e.KeyCode = Windows.Forms.Keys.Escape Then Me.Close()
     End Sub
 
 #End Region

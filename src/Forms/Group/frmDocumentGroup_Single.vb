@@ -30,7 +30,7 @@ Namespace Forms.Group
 
         Private Sub frm_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
             If e.KeyCode = Windows.Forms.Keys.Escape Then
-                Me.Dispose()
+                Me.Close()
             End If
         End Sub
 
