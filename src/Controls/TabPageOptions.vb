@@ -88,6 +88,7 @@ Public Class TabPageOptions
         Dim frm As New DocumentLibrary.Forms.Group.frmDocumentGroup
         ' Modal: blocks until the dialog closes.
         frm.ShowDialog()
+        frm.Dispose()
         frm = Nothing
     End Sub
 End Class

@@ -90,8 +90,9 @@ Public Class frmRiepilog
 
             For Each _Item As DataPLAN_SDK.Data.Common.EntityRow In _EntityDT.Rows
                 ' Contacts are grouped under the upper-cased first character of their name, for
-                ' example "rossi" goes under "R".
-                Dim _ParentName As String = Mid(_Item.NameComplete, 1, 1).ToUpper
+                ' example "rossi" goes under "R"; an empty name goes under the blank group, as a
+                ' name that starts with a space does, since Find refuses an empty key.
+                Dim _ParentName As String = Mid(_Item.NameComplete & " ", 1, 1).ToUpper
                 ' Only top-level nodes are searched, and those are always letter groups.
                 Dim _ParentNode() As TreeNode = tvPeople.Nodes.Find(_ParentName, False)
 

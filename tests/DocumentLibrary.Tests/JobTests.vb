@@ -74,16 +74,21 @@ Public Class JobTests
         Assert.Equal(1, details.DGW.RowCount)
         Assert.Equal("Fatture", details.DGW.Rows(0).Cells("EntityDescriptionDataGridViewTextBoxColumn").Value)
         Assert.Equal("Fattura", details.DGW.Rows(0).Cells("SubEntityDescription").Value)
-        Dim entities = CType(details.cmbEntityName.DataSource, Data.Common.DocumentTypeDataTable).Select().Select(Function(r) CStr(r("EntityName")))
-        Assert.Equal({"Transport"}, entities.ToArray())
+        Dim entities = Function() CType(details.cmbEntityName.DataSource, Data.Common.DocumentTypeDataTable).Select().Select(Function(r) CStr(r("EntityName"))).ToArray()
+        ' Invoice stays to be picked until its credit note is in the group too.
+        Assert.Equal({"Invoice", "Transport"}, entities())
+        details.cmbEntityName.SelectedValue = "Invoice"
+        details.cmbSubEntityType.SelectedValue = CShort(2)
+        details.btnOK.PerformClick()
+        Assert.Equal({"Transport"}, entities())
 
         details.DGW.Rows(0).Selected = True
         details.btnDelete.PerformClick()
-        Assert.Equal(0, details.DGW.RowCount)
+        Assert.Equal(1, details.DGW.RowCount)
 
         Archive.AddDetail(idGroup, "Ghost", 1)
         details = New frmDocumentGroupDetails(idGroup)
-        Assert.Equal("Non presente.", details.DGW.Rows(0).Cells("EntityDescriptionDataGridViewTextBoxColumn").Value)
+        Assert.Equal("Non presente.", details.DGW.Rows(1).Cells("EntityDescriptionDataGridViewTextBoxColumn").Value)
     End Sub
 
     <Fact>
@@ -164,6 +169,10 @@ Public Class JobTests
         Assert.True(Document.IsNumberPresent("Invoice", 1, 1, Year, 0))
         Assert.True(Document.IsNumberPresent("Invoice", 2, 4, Year, 0))
         Assert.False(Document.IsNumberPresent("Invoice", 2, 5, Year, 0))
+        ' An entity name with an apostrophe is grouped like any other.
+        Archive.AddDetail(idGroup, "O'Neil", 1)
+        Assert.Equal(23S, Document.GetLastNumber("O'Neil", 1, Year))
+        Assert.True(Document.IsNumberPresent("O'Neil", 1, 12, Year, 0))
 
         ' Deleting the group, as the groups list does, takes its document types with it.
         Document_Group.Delete(idGroup)

@@ -59,6 +59,7 @@ Public Class frmDocumentGroup
     If frm.ShowDialog = Windows.Forms.DialogResult.OK Then
       Grid_Fill()
     End If
+    frm.Dispose()
     frm = Nothing
   End Sub
 
@@ -79,6 +80,7 @@ Public Class frmDocumentGroup
         If frm.ShowDialog = Windows.Forms.DialogResult.OK Then
           Grid_Fill(RowIndex)
         End If
+        frm.Dispose()
         frm = Nothing
       End If
     Catch ex As Exception
@@ -121,6 +123,7 @@ Public Class frmDocumentGroup
         id = CLng(DGW.SelectedRows(0).Cells(0).Value)
         Dim frm As New frmDocumentGroupDetails(id)
         frm.ShowDialog()
+        frm.Dispose()
         frm = Nothing
       End If
     Catch ex As Exception

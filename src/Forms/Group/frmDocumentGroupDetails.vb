@@ -52,11 +52,11 @@ Public Class frmDocumentGroupDetails
             ' shifts an index still to be visited; deleted rows also drop out of the view bound to
             ' the combo.
             For i As Integer = dtDocumentType.Rows.Count - 1 To 0 Step -1
-                ' Matches on EntityName alone, so a category drops out of the list as soon as any
-                ' of its documents is in the group.
+                ' A category drops out of the list once the group holds as many of its documents
+                ' as the category has types.
                 Dim rows() As DataRow = dtDocumentGroupDetails.Select(dtDocumentGroupDetails.EntityNameColumn.Caption & "='" & _
-                dtDocumentType(i)(dtDocumentType.EntityNameColumn) & "'")
-                If rows.Length > 0 Then dtDocumentType(i).Delete()
+                Replace(dtDocumentType(i)(dtDocumentType.EntityNameColumn), "'", "''") & "'")
+                If rows.Length > 0 AndAlso rows.Length >= Document.GetDocumentTypeDetails(dtDocumentType(i)(dtDocumentType.EntityNameColumn)).Rows.Count Then dtDocumentType(i).Delete()
             Next
 
             ' DisplayMember and ValueMember are set before DataSource because assigning DataSource
@@ -89,7 +89,7 @@ Public Class frmDocumentGroupDetails
             For i As Integer = dtDocumentTypeDetails.Rows.Count - 1 To 0 Step -1
                 ' SubEntityType is written without quotes, so it is compared as a number.
                 Dim rows() As DataRow = dtDocumentGroupDetails.Select(dtDocumentGroupDetails.EntityNameColumn.Caption & "='" & _
-                dtDocumentTypeDetails(i)(dtDocumentTypeDetails.EntityNameColumn) & "' AND " & _
+                Replace(dtDocumentTypeDetails(i)(dtDocumentTypeDetails.EntityNameColumn), "'", "''") & "' AND " & _
                 dtDocumentGroupDetails.SubEntityTypeColumn.Caption & "=" & _
                 dtDocumentTypeDetails(i)(dtDocumentTypeDetails.SubEntityTypeColumn))
                 If rows.Length > 0 Then dtDocumentTypeDetails(i).Delete()

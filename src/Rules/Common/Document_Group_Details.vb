@@ -172,7 +172,7 @@ Namespace Rules.Common
                 For Each DR As Data.Common.Document_Group_DetailsRow In DT.Rows
                     ' Matches the row's EntityName against the company Name; only the first match
                     ' is used.
-                    Company = CType(Companies.Select(Companies.NameColumn.Caption & "='" & DR.EntityName & "'"), DataPLAN_SDK.Data.Security.Security_EntityRow())
+                    Company = CType(Companies.Select(Companies.NameColumn.Caption & "='" & Replace(DR.EntityName, "'", "''") & "'"), DataPLAN_SDK.Data.Security.Security_EntityRow())
 
                     ' When no company matches, the type lookup is skipped, so SubEntityDescription
                     ' is not assigned for that row.

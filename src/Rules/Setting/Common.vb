@@ -12,9 +12,10 @@ Namespace Rules.Setting
     Public Module DB
         Public ReadOnly Property Version() As System.Version
             Get
+                Dim DbConnection As DataPLAN_SDK.Rules.DataAccess.CommandConnection = Nothing
                 Try
                     Dim DT As Data._Settings.SettingsDataTable = New Data._Settings.SettingsDataTable
-                    Dim DbConnection As New DataPLAN_SDK.Rules.DataAccess.CommandConnection(Setting.Archive.StringConnection)
+                    DbConnection = New DataPLAN_SDK.Rules.DataAccess.CommandConnection(Setting.Archive.StringConnection)
                     ' Because a connection is passed in, GetSetting leaves commit and close to
                     ' this property.
                     Dim major As String = Settings.GetSetting("VersionMajor", DbConnection).Rows(0).Item(DT.SettingsValueColumn.Caption)
@@ -24,6 +25,8 @@ Namespace Rules.Setting
                     DbConnection.Connection.Close()
                     Return New System.Version(CInt(major), CInt(minor), CInt(build), CInt(revision))
                 Catch ex As System.Exception
+                    ' A missing or unreadable row leaves the connection open, so it is closed here.
+                    If Not IsNothing(DbConnection) Then DbConnection.Connection.Close()
                     Return New System.Version(0, 0, 0, 0)
                 End Try
             End Get
