@@ -8,13 +8,13 @@ Imports DataPLAN_SDK.Forms
 Namespace Forms.Group
 Public Class frmDocumentGroup
 
-  Private Sub frmSecurityUser_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+  Private Sub frmDocumentGroup_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
     Grid_Fill()
     ' Update permission hides add, edit and delete; Details stays available to everyone.
-    Dim people As Boolean = Security.Common.CheckPermission(Security.Common.Entity_Security, Security.Common.PermitionType.Update)
-    btnNew.Visible = people
-    btnModify.Visible = people
-    btnDelete.Visible = people
+    Dim canUpdate As Boolean = Security.Common.CheckPermission(Security.Common.Entity_Security, Security.Common.PermitionType.Update)
+    btnNew.Visible = canUpdate
+    btnModify.Visible = canUpdate
+    btnDelete.Visible = canUpdate
   End Sub
 
   Private Sub frm_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
