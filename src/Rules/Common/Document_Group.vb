@@ -31,37 +31,37 @@ Public Module Document_Group
     ''' </summary>
     Friend Function AddNew(ByVal DT As Data.Common.Document_GroupDataTable, Optional ByVal CommandConnection As DataPLAN_SDK.Rules.DataAccess.CommandConnection = Nothing) As Long
         DataPLAN_SDK.Rules.Security.Common.HavePermission(Rules.Setting.Common.EntityName, DataPLAN_SDK.Rules.Security.Common.PermitionType.Update)
-        Dim AddCommit As Boolean = False
+        Dim OwnsConnection As Boolean = False
 
         Try
 
             If IsNothing(CommandConnection) Then
-                AddCommit = True
+                OwnsConnection = True
                 CommandConnection = New DataPLAN_SDK.Rules.DataAccess.CommandConnection(Setting.Archive.StringConnection)
             End If
 
             Dim Result As Long = DataPLAN_SDK.Rules.DataAccess.cmdInsert(DT, CommandConnection, False)
 
-            If AddCommit Then CommandConnection.Transaction.Commit()
+            If OwnsConnection Then CommandConnection.Transaction.Commit()
 
             Return Result
         Catch ex As Exception
-            If AddCommit Then CommandConnection.Transaction.Rollback()
+            If OwnsConnection Then CommandConnection.Transaction.Rollback()
             Throw ex
         Finally
-            If AddCommit Then CommandConnection.Connection.Close()
+            If OwnsConnection Then CommandConnection.Connection.Close()
         End Try
     End Function
 
     Friend Sub Modify(ByVal DT_M As Data.Common.Document_GroupDataTable, Optional ByVal CommandConnection As DataPLAN_SDK.Rules.DataAccess.CommandConnection = Nothing)
         DataPLAN_SDK.Rules.Security.Common.HavePermission(Rules.Setting.Common.EntityName, DataPLAN_SDK.Rules.Security.Common.PermitionType.Update)
 
-        Dim AddCommit As Boolean = False
+        Dim OwnsConnection As Boolean = False
 
         Try
 
             If IsNothing(CommandConnection) Then
-                AddCommit = True
+                OwnsConnection = True
                 CommandConnection = New DataPLAN_SDK.Rules.DataAccess.CommandConnection(Setting.Archive.StringConnection)
             End If
 
@@ -74,22 +74,22 @@ Public Module Document_Group
             DT = GetSingle(Id, CommandConnection)
             xPlanToolkit.Common.DataTable.Utility.CopyRow(DT_M.Rows(0), DT.Rows(0), DT)
             DataPLAN_SDK.Rules.DataAccess.cmdModify(DT, CommandConnection)
-            If AddCommit Then CommandConnection.Transaction.Commit()
+            If OwnsConnection Then CommandConnection.Transaction.Commit()
         Catch ex As Exception
-            If AddCommit Then CommandConnection.Transaction.Rollback()
+            If OwnsConnection Then CommandConnection.Transaction.Rollback()
             Throw ex
         Finally
-            If AddCommit Then CommandConnection.Connection.Close()
+            If OwnsConnection Then CommandConnection.Connection.Close()
         End Try
     End Sub
 
     Friend Sub Delete(ByVal Id As Integer, Optional ByVal CommandConnection As DataPLAN_SDK.Rules.DataAccess.CommandConnection = Nothing)
         DataPLAN_SDK.Rules.Security.Common.HavePermission(Rules.Setting.Common.EntityName, DataPLAN_SDK.Rules.Security.Common.PermitionType.Update)
-        Dim AddCommit As Boolean = False
+        Dim OwnsConnection As Boolean = False
 
         Try
             If IsNothing(CommandConnection) Then
-                AddCommit = True
+                OwnsConnection = True
                 CommandConnection = New DataPLAN_SDK.Rules.DataAccess.CommandConnection(Setting.Archive.StringConnection)
             End If
 
@@ -97,23 +97,23 @@ Public Module Document_Group
             Dim DT As New Data.Common.Document_GroupDataTable
 
             DataPLAN_SDK.Rules.DataAccess.cmdDelete(DT.TableName, " WHERE " & DT.IdColumn.Caption & " = " & CStr(Id), CommandConnection)
-            If AddCommit Then CommandConnection.Transaction.Commit()
+            If OwnsConnection Then CommandConnection.Transaction.Commit()
         Catch ex As Exception
-            If AddCommit Then CommandConnection.Transaction.Rollback()
+            If OwnsConnection Then CommandConnection.Transaction.Rollback()
             Throw ex
         Finally
-            If AddCommit Then CommandConnection.Connection.Close()
+            If OwnsConnection Then CommandConnection.Connection.Close()
         End Try
     End Sub
 
     Friend Function GetList(ByVal Condition As String, Optional ByVal CommandConnection As DataPLAN_SDK.Rules.DataAccess.CommandConnection = Nothing) As Data.Common.Document_GroupDataTable
         DataPLAN_SDK.Rules.Security.Common.HavePermission(Rules.Setting.Common.EntityName, DataPLAN_SDK.Rules.Security.Common.PermitionType.Read)
-        Dim CommitAdd As Boolean = False
+        Dim OwnsConnection As Boolean = False
         Dim Result As Data.Common.Document_GroupDataTable
 
         Try
             If IsNothing(CommandConnection) Then
-                CommitAdd = True
+                OwnsConnection = True
                 CommandConnection = New DataPLAN_SDK.Rules.DataAccess.CommandConnection(Setting.Archive.StringConnection)
             End If
             Dim DT As New Data.Common.Document_GroupDataTable
@@ -123,25 +123,25 @@ Public Module Document_Group
             ' row, and any filter must include its own WHERE.
             SQL &= " " & Condition
             Result = CType(DataPLAN_SDK.Rules.DataAccess.cmdSelect(DT, SQL, CommandConnection), Data.Common.Document_GroupDataTable)
-            If CommitAdd Then CommandConnection.Transaction.Commit()
+            If OwnsConnection Then CommandConnection.Transaction.Commit()
             Return Result
         Catch ex As Exception
-            If CommitAdd Then CommandConnection.Transaction.Rollback()
+            If OwnsConnection Then CommandConnection.Transaction.Rollback()
             Throw ex
         Finally
-            If CommitAdd Then CommandConnection.Connection.Close()
+            If OwnsConnection Then CommandConnection.Connection.Close()
         End Try
 
     End Function
 
     Friend Function GetSingle(ByVal Id As Long, Optional ByVal CommandConnection As DataPLAN_SDK.Rules.DataAccess.CommandConnection = Nothing) As Data.Common.Document_GroupDataTable
         DataPLAN_SDK.Rules.Security.Common.HavePermission(Rules.Setting.Common.EntityName, DataPLAN_SDK.Rules.Security.Common.PermitionType.Read)
-        Dim CommitAdd As Boolean = False
+        Dim OwnsConnection As Boolean = False
         Dim Result As Data.Common.Document_GroupDataTable
 
         Try
             If IsNothing(CommandConnection) Then
-                CommitAdd = True
+                OwnsConnection = True
                 CommandConnection = New DataPLAN_SDK.Rules.DataAccess.CommandConnection(Setting.Archive.StringConnection)
             End If
             Dim DT As New Data.Common.Document_GroupDataTable
@@ -149,14 +149,14 @@ Public Module Document_Group
             ' empty when no group has this Id.
             Result = GetList(" WHERE " & DT.IdColumn.Caption & " = " & CStr(Id), CommandConnection)
 
-            If CommitAdd Then CommandConnection.Transaction.Commit()
+            If OwnsConnection Then CommandConnection.Transaction.Commit()
 
             Return Result
         Catch ex As Exception
-            If CommitAdd Then CommandConnection.Transaction.Rollback()
+            If OwnsConnection Then CommandConnection.Transaction.Rollback()
             Throw ex
         Finally
-            If CommitAdd Then CommandConnection.Connection.Close()
+            If OwnsConnection Then CommandConnection.Connection.Close()
         End Try
 
     End Function

@@ -94,35 +94,33 @@ Namespace Rules.Common
         ''' </summary>
         Friend Function AddNew(ByVal DT As Data.Common.Document_Group_DetailsDataTable, Optional ByVal CommandConnection As CommandConnection = Nothing) As Long
             DataPLAN_SDK.Rules.Security.Common.HavePermission(DocumentLibrary.Rules.Setting.Common.EntityName, DataPLAN_SDK.Rules.Security.Common.PermitionType.Update)
-            Dim Committed As Boolean = False
+            Dim OwnsConnection As Boolean = False
             Try
-                ' Committed means "this call owns the connection", not that a commit has already
-                ' happened.
                 If IsNothing(CommandConnection) Then
-                    Committed = True
+                    OwnsConnection = True
                     CommandConnection = New CommandConnection(Archive.StringConnection)
                 End If
 
                 Dim NewId As Long = cmdInsert(DT, CommandConnection, False)
 
-                If Committed Then CommandConnection.Transaction.Commit()
+                If OwnsConnection Then CommandConnection.Transaction.Commit()
                 Return NewId
             Catch ex As Exception
                 ' A caller's transaction is never rolled back here; the caller decides after
                 ' catching the rethrown exception.
-                If Committed Then CommandConnection.Transaction.Rollback()
+                If OwnsConnection Then CommandConnection.Transaction.Rollback()
                 Throw ex
             Finally
-                If Committed Then CommandConnection.Connection.Close()
+                If OwnsConnection Then CommandConnection.Connection.Close()
             End Try
         End Function
 
         Friend Sub Delete(ByVal Id As Long, Optional ByVal CommandConnection As CommandConnection = Nothing)
             DataPLAN_SDK.Rules.Security.Common.HavePermission(DocumentLibrary.Rules.Setting.Common.EntityName, DataPLAN_SDK.Rules.Security.Common.PermitionType.Update)
-            Dim Committed As Boolean = False
+            Dim OwnsConnection As Boolean = False
             Try
                 If IsNothing(CommandConnection) Then
-                    Committed = True
+                    OwnsConnection = True
                     CommandConnection = New CommandConnection(Archive.StringConnection)
                 End If
 
@@ -132,12 +130,12 @@ Namespace Rules.Common
                 ' Deletes by the row Id column, not by IdGroup.
                 cmdDelete(DT.TableName, " WHERE " & DT.IdColumn.Caption & " =" & Id, CommandConnection)
 
-                If Committed Then CommandConnection.Transaction.Commit()
+                If OwnsConnection Then CommandConnection.Transaction.Commit()
             Catch ex As Exception
-                If Committed Then CommandConnection.Transaction.Rollback()
+                If OwnsConnection Then CommandConnection.Transaction.Rollback()
                 Throw ex
             Finally
-                If Committed Then CommandConnection.Connection.Close()
+                If OwnsConnection Then CommandConnection.Connection.Close()
             End Try
         End Sub
 
@@ -149,10 +147,10 @@ Namespace Rules.Common
         ''' </summary>
         Friend Function GetList(ByVal Condition As String, ByVal CommandConnection As CommandConnection) As Data.Common.Document_Group_DetailsDataTable
             DataPLAN_SDK.Rules.Security.Common.HavePermission(DocumentLibrary.Rules.Setting.Common.EntityName, DataPLAN_SDK.Rules.Security.Common.PermitionType.Read)
-            Dim Committed As Boolean = False
+            Dim OwnsConnection As Boolean = False
             Try
                 If IsNothing(CommandConnection) Then
-                    Committed = True
+                    OwnsConnection = True
                     CommandConnection = New CommandConnection(Archive.StringConnection)
                 End If
 
@@ -198,13 +196,13 @@ Namespace Rules.Common
 
                 ' On a caller's connection nothing is committed, so the caller's transaction stays
                 ' open.
-                If Committed Then CommandConnection.Transaction.Commit()
+                If OwnsConnection Then CommandConnection.Transaction.Commit()
                 Return DT
             Catch ex As Exception
-                If Committed Then CommandConnection.Transaction.Rollback()
+                If OwnsConnection Then CommandConnection.Transaction.Rollback()
                 Throw ex
             Finally
-                If Committed Then CommandConnection.Connection.Close()
+                If OwnsConnection Then CommandConnection.Connection.Close()
             End Try
         End Function
     End Module

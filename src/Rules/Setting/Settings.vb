@@ -10,10 +10,10 @@ Namespace Rules.Setting
         ''' error, so callers reading Rows(0) must expect that case.
         ''' </summary>
         Friend Function GetSetting(ByVal Name As String, Optional ByVal CommandConnection As DataPLAN_SDK.Rules.DataAccess.CommandConnection = Nothing) As Data._Settings.SettingsDataTable
-            Dim Committed As Boolean = False
+            Dim OwnsConnection As Boolean = False
             Try
                 If IsNothing(CommandConnection) Then
-                    Committed = True
+                    OwnsConnection = True
                     CommandConnection = New DataPLAN_SDK.Rules.DataAccess.CommandConnection(Archive.StringConnection)
                 End If
 
@@ -21,13 +21,13 @@ Namespace Rules.Setting
 
                 DT = DataPLAN_SDK.Rules.DataAccess.cmdSelect(DT, "SELECT * FROM " & DT.TableName & " WHERE " & DT.SettingsNameColumn.Caption & "='" & Replace(Name, "'", "''") & "'", CommandConnection)
 
-                If Committed Then CommandConnection.Transaction.Commit()
+                If OwnsConnection Then CommandConnection.Transaction.Commit()
                 Return DT
             Catch ex As Exception
-                If Committed Then CommandConnection.Transaction.Rollback()
+                If OwnsConnection Then CommandConnection.Transaction.Rollback()
                 Throw ex
             Finally
-                If Committed Then CommandConnection.Connection.Close()
+                If OwnsConnection Then CommandConnection.Connection.Close()
             End Try
         End Function
 
