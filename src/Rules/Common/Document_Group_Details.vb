@@ -162,22 +162,22 @@ Namespace Rules.Common
                 DT = cmdSelect(DT, SQL, CommandConnection)
 
                 'Per ogni riga tento di presentare le descrizioni
-                Dim Companies As DataPLAN_SDK.Data.Security.Security_EntityDataTable = DataPLAN_SDK.Rules.Security.Security_Entity.GetList
+                Dim SecurityEntities As DataPLAN_SDK.Data.Security.Security_EntityDataTable = DataPLAN_SDK.Rules.Security.Security_Entity.GetList
 
-                ' The company list is read once per call and then filtered in memory for each row.
-                Dim Company() As DataPLAN_SDK.Data.Security.Security_EntityRow
+                ' The entity list is read once per call and then filtered in memory for each row.
+                Dim SecurityEntity() As DataPLAN_SDK.Data.Security.Security_EntityRow
                 Dim DocumentTypeDetails() As Data.Common.DocumentTypeDetailsRow
                 For Each DR As Data.Common.Document_Group_DetailsRow In DT.Rows
-                    ' Matches the row's EntityName against the company Name; only the first match
+                    ' Matches the row's EntityName against the entity Name; only the first match
                     ' is used.
-                    Company = CType(Companies.Select(Companies.NameColumn.Caption & "='" & Replace(DR.EntityName, "'", "''") & "'"), DataPLAN_SDK.Data.Security.Security_EntityRow())
+                    SecurityEntity = CType(SecurityEntities.Select(SecurityEntities.NameColumn.Caption & "='" & Replace(DR.EntityName, "'", "''") & "'"), DataPLAN_SDK.Data.Security.Security_EntityRow())
 
-                    ' When no company matches, the type lookup is skipped, so SubEntityDescription
+                    ' When no entity matches, the type lookup is skipped, so SubEntityDescription
                     ' is not assigned for that row.
-                    If Company.Length = 0 Then
+                    If SecurityEntity.Length = 0 Then
                         DR.EntityDescription = "Non presente."
                     Else
-                        DR.EntityDescription = Company(0).Description
+                        DR.EntityDescription = SecurityEntity(0).Description
 
                         ' Type details are fetched again for every row, even for rows sharing the
                         ' same EntityName.
