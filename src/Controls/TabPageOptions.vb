@@ -75,7 +75,7 @@ Public Class TabPageOptions
         m_btnAddGroupNumber.Anchor = AnchorStyles.Left
         m_btnAddGroupNumber.Text = "..."
 
-        m_btnAddGroupNumber.Width = "30"
+        m_btnAddGroupNumber.Width = 30
         m_btnAddGroupNumber.UseVisualStyleBackColor = True
 
         m_tbl.Controls.Add(m_btnAddGroupNumber, 1, m_tbl.RowCount)

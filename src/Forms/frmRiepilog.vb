@@ -6,9 +6,9 @@ Public Class frmRiepilog
     Public Sub New()
         InitializeComponent()
 
-        Dim _Item As New DataPLAN_SDK.Data.Common.EntityDataTable()
+        Dim _EntityDT As New DataPLAN_SDK.Data.Common.EntityDataTable()
 
-        srcGrid.InsertItem("Nome:", _Item.NameCompleteColumn.Caption, String.Empty, xPlanToolkit.Drawing.Format.Common.Value.Text, Nothing, "", True)
+        srcGrid.InsertItem("Nome:", _EntityDT.NameCompleteColumn.Caption, String.Empty, xPlanToolkit.Drawing.Format.Common.Value.Text, Nothing, "", True)
     End Sub
 
 #Region "Form"
@@ -45,33 +45,29 @@ Public Class frmRiepilog
 
     Private Sub cmbPeopleEntityName_Fill()
         Try
-            Try
-                Dim _DocumentPeopleEntityName As New DataPLAN_SDK.Data.Common.DocumentPeopleEntityNameDataTable()
-                _DocumentPeopleEntityName.Merge(DataPLAN_SDK.Rules.Common.Document.DocumentPeopleEntityNameGetList)
+            Dim _DocumentPeopleEntityName As New DataPLAN_SDK.Data.Common.DocumentPeopleEntityNameDataTable()
+            _DocumentPeopleEntityName.Merge(DataPLAN_SDK.Rules.Common.Document.DocumentPeopleEntityNameGetList)
 
-                cmbPeopleEntityName.DisplayMember = _DocumentPeopleEntityName.EntityDescriptionColumn.Caption
-                cmbPeopleEntityName.ValueMember = _DocumentPeopleEntityName.EntityNameColumn.Caption
-                cmbPeopleEntityName.DataSource = _DocumentPeopleEntityName
+            cmbPeopleEntityName.DisplayMember = _DocumentPeopleEntityName.EntityDescriptionColumn.Caption
+            cmbPeopleEntityName.ValueMember = _DocumentPeopleEntityName.EntityNameColumn.Caption
+            cmbPeopleEntityName.DataSource = _DocumentPeopleEntityName
 
-                ' The images are added in the same order as the combo rows. The tree later uses
-                ' the combo's SelectedIndex as the image index, so both lists must stay aligned
-                ' one to one.
-                ImageList1.Images.Clear()
-                For Each _Item As DataPLAN_SDK.Data.Common.DocumentPeopleEntityNameRow In _DocumentPeopleEntityName
-                    ImageList1.Images.Add(xPlanToolkit.Drawing.Image.Dialog.BytesToImg(_Item.Image))
-                Next
+            ' The images are added in the same order as the combo rows. The tree later uses
+            ' the combo's SelectedIndex as the image index, so both lists must stay aligned
+            ' one to one.
+            ImageList1.Images.Clear()
+            For Each _Item As DataPLAN_SDK.Data.Common.DocumentPeopleEntityNameRow In _DocumentPeopleEntityName
+                ImageList1.Images.Add(xPlanToolkit.Drawing.Image.Dialog.BytesToImg(_Item.Image))
+            Next
 
-                ' With no categories the combo stays disabled and has no selection, so the tree
-                ' and grid stay empty.
-                If cmbPeopleEntityName.Items.Count > 0 Then
-                    cmbPeopleEntityName.Enabled = True
-                    cmbPeopleEntityName.SelectedIndex = 0
-                Else
-                    cmbPeopleEntityName.Enabled = False
-                End If
-            Catch ex As Exception
-                xPlanToolkit.Windows.Form.MessageBox.Dialog.Show(ex)
-            End Try
+            ' With no categories the combo stays disabled and has no selection, so the tree
+            ' and grid stay empty.
+            If cmbPeopleEntityName.Items.Count > 0 Then
+                cmbPeopleEntityName.Enabled = True
+                cmbPeopleEntityName.SelectedIndex = 0
+            Else
+                cmbPeopleEntityName.Enabled = False
+            End If
         Catch ex As Exception
             xPlanToolkit.Windows.Form.MessageBox.Dialog.Show(ex)
         End Try
@@ -297,7 +293,6 @@ Public Class frmRiepilog
                 xPlanToolkit.Windows.Form.MessageBox.Dialog.Show("Nessuna riga selezionata", "Si sono verificati i seguenti errori:", System.Windows.Forms.MessageBoxButtons.OK, _
                                  xPlanToolkit.Windows.Form.MessageBox.Dialog.Icon.Information)
             Else
-                Dim _Key As Integer = 0
                 Dim _Result As DialogResult = DialogResult.None
                 For Each row As DataGridViewRow In DGW.SelectedRows
                     ' Cell 0 is the hidden Id column, because it comes first in the designer

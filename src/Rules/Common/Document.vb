@@ -37,7 +37,7 @@ Public Module Document
                     ' This skips groups whose rows do not hold this exact entity and sub-type
                     ' pair. EntityName is placed in quotes inside a DataTable.Select filter
                     ' expression.
-                    Dim Document_GroupRows() As Data.Common.Document_Group_DetailsRow = CType(DT_Common_Group_DetailsDataTable.Select(DT_Common_Group_DetailsDataTable.EntityNameColumn.Caption & "='" & Replace(CStr(EntityName), "'", "''") & "' AND " & DT_Common_Group_DetailsDataTable.SubEntityTypeColumn.Caption & "=" & CStr(SubEntityType)), Data.Common.Document_Group_DetailsRow())
+                    Dim Document_GroupRows() As Data.Common.Document_Group_DetailsRow = CType(DT_Common_Group_DetailsDataTable.Select(DT_Common_Group_DetailsDataTable.EntityNameColumn.Caption & "='" & Replace(EntityName, "'", "''") & "' AND " & DT_Common_Group_DetailsDataTable.SubEntityTypeColumn.Caption & "=" & CStr(SubEntityType)), Data.Common.Document_Group_DetailsRow())
 
                     If Document_GroupRows.Length > 0 Then
                         For Each [Lib] As DataPLAN_SDK.Common.LibraryInfo In Rules.Setup.Common.SubLibrary.LoadedLibrarys
@@ -87,7 +87,7 @@ Public Module Document
             Else
                 For Each row As Data.Common.Document_Group_DetailsRow In DT_Document_Group_Details.Rows
                     Dim DT_Common_Group_DetailsDataTable As Data.Common.Document_Group_DetailsDataTable = Rules.Common.Document_Group_Details.GetList(CLng(row.IdGroup))
-                    Dim Document_GroupRows() As Data.Common.Document_Group_DetailsRow = CType(DT_Common_Group_DetailsDataTable.Select(DT_Common_Group_DetailsDataTable.EntityNameColumn.Caption & "='" & Replace(CStr(EntityName), "'", "''") & "' AND " & DT_Common_Group_DetailsDataTable.SubEntityTypeColumn.Caption & "=" & CStr(SubEntityType)), Data.Common.Document_Group_DetailsRow())
+                    Dim Document_GroupRows() As Data.Common.Document_Group_DetailsRow = CType(DT_Common_Group_DetailsDataTable.Select(DT_Common_Group_DetailsDataTable.EntityNameColumn.Caption & "='" & Replace(EntityName, "'", "''") & "' AND " & DT_Common_Group_DetailsDataTable.SubEntityTypeColumn.Caption & "=" & CStr(SubEntityType)), Data.Common.Document_Group_DetailsRow())
 
                     If Document_GroupRows.Length > 0 Then
                         For Each [Lib] As DataPLAN_SDK.Common.LibraryInfo In Rules.Setup.Common.SubLibrary.LoadedLibrarys

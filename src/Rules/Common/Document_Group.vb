@@ -12,8 +12,7 @@ Public Module Document_Group
         Dim CommandConnection As New DataPLAN_SDK.Rules.DataAccess.CommandConnection(Setting.Archive.StringConnection)
 
         Try
-            Dim Result As New Data.Common.Document_GroupDataTable
-            Result = GetList(String.Empty, CommandConnection)
+            Dim Result As Data.Common.Document_GroupDataTable = GetList(String.Empty, CommandConnection)
             CommandConnection.Transaction.Commit()
             Return Result
         Catch ex As Exception
@@ -67,11 +66,10 @@ Public Module Document_Group
 
             ' Only the first row of DT_M is used, and an empty table throws here.
             Dim Id As Long = CLng(DT_M.Rows(0)(DT_M.IdColumn))
-            Dim DT As New Data.Common.Document_GroupDataTable
             ' The stored row is loaded first and the supplied values are copied onto it, so
             ' cmdModify works on a row read from the database. If no group has this Id, DT.Rows(0)
             ' throws.
-            DT = GetSingle(Id, CommandConnection)
+            Dim DT As Data.Common.Document_GroupDataTable = GetSingle(Id, CommandConnection)
             xPlanToolkit.Common.DataTable.Utility.CopyRow(DT_M.Rows(0), DT.Rows(0), DT)
             DataPLAN_SDK.Rules.DataAccess.cmdModify(DT, CommandConnection)
             If OwnsConnection Then CommandConnection.Transaction.Commit()

@@ -41,10 +41,8 @@ Namespace Rules.Setting
 
                 ' The read goes through this same connection, so the read and the modify share one
                 ' transaction. GetSetting leaves the commit to this method.
-                Dim DT As New Data._Settings.SettingsDataTable
-
                 'Leggo l'impostazione precedente nella stessa connessione
-                DT = GetSetting(Name, CommandConnection)
+                Dim DT As Data._Settings.SettingsDataTable = GetSetting(Name, CommandConnection)
 
                 'Aggiorno i valori
                 DT.Rows(0).Item(DT.SettingsNameColumn.Caption) = Name
