@@ -55,7 +55,7 @@ Partial Class frmRiepilog
         Me.DocumentNumber = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.IdPeopleDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.TotalIVADataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
-        Me.DGW_Contect = New System.Windows.Forms.ContextMenuStrip(Me.components)
+        Me.DGW_Context = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.btnAdd = New System.Windows.Forms.ToolStripMenuItem
         Me.btnModifyDGW = New System.Windows.Forms.ToolStripMenuItem
         Me.btnDeleteDGW = New System.Windows.Forms.ToolStripMenuItem
@@ -73,7 +73,7 @@ Partial Class frmRiepilog
         Me.SplitContainer1.SuspendLayout()
         Me.Tv_Context.SuspendLayout()
         CType(Me.DGW, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.DGW_Contect.SuspendLayout()
+        Me.DGW_Context.SuspendLayout()
         CType(Me.BindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Common, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.StatusStrip1.SuspendLayout()
@@ -243,7 +243,7 @@ Partial Class frmRiepilog
         Me.DGW.BackgroundColor = System.Drawing.Color.White
         Me.DGW.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DGW.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.IdDataGridViewTextBoxColumn, Me.ColumnImage, Me.DGW_EntityNameColumn, Me.EntityDescription, Me.DGW_SubEntityTypeColumn, Me.SubEntityDescriptionDataGridViewTextBoxColumn, Me.DGW_DocumentDateColumn, Me.DocumentNumber, Me.IdPeopleDataGridViewTextBoxColumn, Me.TotalIVADataGridViewTextBoxColumn})
-        Me.DGW.ContextMenuStrip = Me.DGW_Contect
+        Me.DGW.ContextMenuStrip = Me.DGW_Context
         Me.DGW.Cursor = System.Windows.Forms.Cursors.Hand
         Me.DGW.DataSource = Me.BindingSource
         Me.DGW.Dock = System.Windows.Forms.DockStyle.Fill
@@ -349,11 +349,11 @@ Partial Class frmRiepilog
         Me.TotalIVADataGridViewTextBoxColumn.Name = "TotalIVADataGridViewTextBoxColumn"
         Me.TotalIVADataGridViewTextBoxColumn.ReadOnly = True
         '
-        'DGW_Contect
+        'DGW_Context
         '
-        Me.DGW_Contect.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.btnAdd, Me.btnModifyDGW, Me.btnDeleteDGW})
-        Me.DGW_Contect.Name = "DGW_ContextMenu"
-        Me.DGW_Contect.Size = New System.Drawing.Size(153, 92)
+        Me.DGW_Context.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.btnAdd, Me.btnModifyDGW, Me.btnDeleteDGW})
+        Me.DGW_Context.Name = "DGW_ContextMenu"
+        Me.DGW_Context.Size = New System.Drawing.Size(153, 92)
         '
         'btnAdd
         '
@@ -440,7 +440,7 @@ Partial Class frmRiepilog
         Me.SplitContainer1.ResumeLayout(False)
         Me.Tv_Context.ResumeLayout(False)
         CType(Me.DGW, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.DGW_Contect.ResumeLayout(False)
+        Me.DGW_Context.ResumeLayout(False)
         CType(Me.BindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.Common, System.ComponentModel.ISupportInitialize).EndInit()
         Me.StatusStrip1.ResumeLayout(False)
@@ -463,7 +463,7 @@ Partial Class frmRiepilog
     Friend WithEvents Common As DocumentLibrary.Data.Common
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents txtYear As System.Windows.Forms.NumericUpDown
-    Friend WithEvents DGW_Contect As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents DGW_Context As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents btnModifyDGW As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents btnDeleteDGW As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents btnAdd As System.Windows.Forms.ToolStripMenuItem

@@ -1,7 +1,7 @@
 Namespace Rules.Setup
     Public Module Common
         ''' <summary>
-        ''' Module-wide field that holds Nothing until something assigns it.
+        ''' The document modules' loader; the host hands it in before opening any screen.
         ''' </summary>
         Public SubLibrary As DataPLAN_SDK.Rules.Library
 
